@@ -52,8 +52,8 @@ Partial Class EnterHours
         'dtpDate
         '
         Me.dtpDate.Location = New System.Drawing.Point(88, 24)
-        Me.dtpDate.MaxDate = New Date(2006, 12, 31, 0, 0, 0, 0)
-        Me.dtpDate.MinDate = New Date(2006, 1, 1, 0, 0, 0, 0)
+        Me.dtpDate.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.dtpDate.MinDate = New Date(1753, 1, 1, 0, 0, 0, 0)
         Me.dtpDate.Name = "dtpDate"
         Me.dtpDate.Size = New System.Drawing.Size(249, 22)
         Me.dtpDate.TabIndex = 5

@@ -40,10 +40,10 @@ Public Class EnterHours
 
         '  Build the time object that will carry a unit time data.
         TELSALIXTimeSheet.WorkDate = dtpDate.Value.ToShortDateString
-        ' Every time list needs a selection, since SelectedItem.ToString is called on each; "9:30
+        ' Each time list's text is read, so a typed time is kept and a list left empty gives ""; "9:30
         ' " plus "PM" gives "9:30 PM".
-        TELSALIXTimeSheet.StartTime = cboStartTime.SelectedItem.ToString & cboAMPM_StartTime.SelectedItem.ToString
-        TELSALIXTimeSheet.EndTime = cboEndTime.SelectedItem.ToString & cboAMPM_EndTime.SelectedItem.ToString
+        TELSALIXTimeSheet.StartTime = cboStartTime.Text & cboAMPM_StartTime.Text
+        TELSALIXTimeSheet.EndTime = cboEndTime.Text & cboAMPM_EndTime.Text
         TELSALIXTimeSheet.Activity = cboActivity.GetItemText(cboActivity.SelectedItem)
         TELSALIXTimeSheet.Site = cboSite.GetItemText(cboSite.SelectedItem)
 

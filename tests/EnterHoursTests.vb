@@ -38,6 +38,14 @@ Public Class EnterHoursTests
         Dim after As List(Of String()) = HoursRows()
         Assert.Equal(before.Count + 1, after.Count)
         Assert.Equal({New Date(2006, 3, 7).ToShortDateString, "9:30 AM", "5:45 PM", "Repair", "North Plant"}, after.Last())
+
+        ' A date outside 2006, a typed time and a log-out AM/PM left empty.
+        form.dtpDate.Value = New Date(2026, 12, 15)
+        form.cboStartTime.Text = "8:10"
+        form.cboAMPM_EndTime.SelectedIndex = -1
+        form.btnSubmit.PerformClick()
+
+        Assert.Equal({New Date(2026, 12, 15).ToShortDateString, "8:10AM", "5:45 ", "Repair", "North Plant"}, HoursRows().Last())
     End Sub
 
     <Fact>
